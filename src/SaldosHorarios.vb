@@ -1,0 +1,2 @@
+Partial Class SaldosHorarios
+End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' What the back end does with each typed DataSet: sends it through XmlSerializer (as a web
-''' service does), exports its schema, sends it through BinaryFormatter, clones and copies it.
+''' service does), exports its schema, sends it through BinaryFormatter and copies it (Copy goes through Clone).
 ''' Each DataSet's test class inherits these tests and says how to fill one.
 ''' </summary>
 Public MustInherit Class ComoLoLlevaElBackEnd(Of T As DataSet)

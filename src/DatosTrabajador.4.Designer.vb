@@ -311,12 +311,7 @@ Partial Public Class DatosTrabajador
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property IDA3Trabajador() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableIdentificativos.IDA3TrabajadorColumn)
-                If (value Is Nothing) Then
-                    Return Nothing
-                Else
-                    Return CType(value,Guid)
-                End If
+                Return CType(Me(Me.tableIdentificativos.IDA3TrabajadorColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableIdentificativos.IDA3TrabajadorColumn) = value

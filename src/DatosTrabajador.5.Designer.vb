@@ -48,12 +48,7 @@ Partial Public Class DatosTrabajador
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property IDA3Trabajador() As Global.System.Guid
             Get
-                Dim retVal As Object = Me(Me.tableLaborales.IDA3TrabajadorColumn)
-                If (retVal Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(retVal,Global.System.Guid)
-                End If
+                Return CType(Me(Me.tableLaborales.IDA3TrabajadorColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableLaborales.IDA3TrabajadorColumn) = value
@@ -91,12 +86,7 @@ Partial Public Class DatosTrabajador
         Public Property IDA3PuestoTrabajo() As Global.System.Guid
             Get
                 Try 
-                    Dim retVal As Object = Me(Me.tableLaborales.IDA3PuestoTrabajoColumn)
-                    If (retVal Is Nothing) Then
-                        Return New Global.System.Guid()
-                    Else
-                        Return CType(retVal,Global.System.Guid)
-                    End If
+                    Return CType(Me(Me.tableLaborales.IDA3PuestoTrabajoColumn),Global.System.Guid)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'IDA3PuestoTrabajo' in table 'Laborales' is DBNull.", e)
                 End Try
@@ -142,12 +132,7 @@ Partial Public Class DatosTrabajador
         Public Property IDA3Categoria() As Global.System.Guid
             Get
                 Try 
-                    Dim retVal As Object = Me(Me.tableLaborales.IDA3CategoriaColumn)
-                    If (retVal Is Nothing) Then
-                        Return New Global.System.Guid()
-                    Else
-                        Return CType(retVal,Global.System.Guid)
-                    End If
+                    Return CType(Me(Me.tableLaborales.IDA3CategoriaColumn),Global.System.Guid)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'IDA3Categoria' in table 'Laborales' is DBNull.", e)
                 End Try
@@ -192,12 +177,7 @@ Partial Public Class DatosTrabajador
         Public Property IDA3Convenio() As Global.System.Guid
             Get
                 Try 
-                    Dim retVal As Object = Me(Me.tableLaborales.IDA3ConvenioColumn)
-                    If (retVal Is Nothing) Then
-                        Return New Global.System.Guid()
-                    Else
-                        Return CType(retVal,Global.System.Guid)
-                    End If
+                    Return CType(Me(Me.tableLaborales.IDA3ConvenioColumn),Global.System.Guid)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'IDA3Convenio' in table 'Laborales' is DBNull.", e)
                 End Try
@@ -378,12 +358,7 @@ Partial Public Class DatosTrabajador
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property IDA3Trabajador() As Global.System.Guid
             Get
-                Dim retVal As Object = Me(Me.tableDomicilio.IDA3TrabajadorColumn)
-                If (retVal Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(retVal,Global.System.Guid)
-                End If
+                Return CType(Me(Me.tableDomicilio.IDA3TrabajadorColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableDomicilio.IDA3TrabajadorColumn) = value
@@ -842,12 +817,7 @@ Partial Public Class DatosTrabajador
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property IDA3NodoImputacion() As Global.System.Guid
             Get
-                Dim retVal As Object = Me(Me.tableImputacion.IDA3NodoImputacionColumn)
-                If (retVal Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(retVal,Global.System.Guid)
-                End If
+                Return CType(Me(Me.tableImputacion.IDA3NodoImputacionColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableImputacion.IDA3NodoImputacionColumn) = value
@@ -990,12 +960,7 @@ Partial Public Class DatosTrabajador
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property IDA3Trabajador() As Global.System.Guid
             Get
-                Dim retVal As Object = Me(Me.tableImputacion.IDA3TrabajadorColumn)
-                If (retVal Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(retVal,Global.System.Guid)
-                End If
+                Return CType(Me(Me.tableImputacion.IDA3TrabajadorColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableImputacion.IDA3TrabajadorColumn) = value
@@ -1119,12 +1084,7 @@ Partial Public Class DatosTrabajador
         Public Property IDA3Trabajador() As Global.System.Guid
             Get
                 Try 
-                    Dim retVal As Object = Me(Me.tablePeriodos.IDA3TrabajadorColumn)
-                    If (retVal Is Nothing) Then
-                        Return New Global.System.Guid()
-                    Else
-                        Return CType(retVal,Global.System.Guid)
-                    End If
+                    Return CType(Me(Me.tablePeriodos.IDA3TrabajadorColumn),Global.System.Guid)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'IDA3Trabajador' in table 'Periodos' is DBNull.", e)
                 End Try
